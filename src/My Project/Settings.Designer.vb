@@ -1,0 +1,48 @@
+Namespace My
+
+    'The user's settings: the current user and password, saved with My.Settings.Save().
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
+
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+                Return defaultInstance
+            End Get
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property User() As String
+            Get
+                Return CType(Me("User"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("User") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Password() As String
+            Get
+                Return CType(Me("Password"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Password") = value
+            End Set
+        End Property
+    End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.WindowsApplication2.My.MySettings
+            Get
+                Return Global.WindowsApplication2.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace

@@ -233,9 +233,8 @@ Public Class Diary
 
         Dim msgForm As DialogResult
 
-        'Quit the program altogether if the form's text hasn't changed at all
+        'Nothing to save if the form's text hasn't changed at all: the program quits when no window of it is left
         If textChanged = False Then
-            End
 
         Else
 

@@ -6,7 +6,7 @@ Public NotInheritable Class Simple3Des
     Private TripleDes As New Security.Cryptography.TripleDESCryptoServiceProvider
 
     Public Sub New(ByVal key As String)
-        'Derive the key and the initialization vector from the password's hash
+        'The key comes from the password's hash, the initialization vector from a fixed one
         TripleDes.Key = TruncateHash(key, TripleDes.KeySize \ 8)
         TripleDes.IV = TruncateHash("", TripleDes.BlockSize \ 8)
     End Sub
@@ -25,7 +25,7 @@ Public NotInheritable Class Simple3Des
         Return Convert.ToBase64String(cryptBytes)
     End Function
 
-    'Throws CryptographicException when the password is wrong
+    'Throws CryptographicException when the password is wrong (the padding does not check out)
     Public Function DecryptData(ByVal encryptedtext As String) As String
         Dim cryptBytes() As Byte = Convert.FromBase64String(encryptedtext)
         Dim plainBytes() As Byte = TripleDes.CreateDecryptor().TransformFinalBlock(cryptBytes, 0, cryptBytes.Length)

@@ -85,6 +85,10 @@ Public Class DiaryTests
         Dim text = "Congratulations! ann you have started your diary!"
         Assert.Equal(text, ReadDiary("ann", "pw"))
         Assert.Equal("ann", Global.WindowsApplication2.My.MySettings.Default.User)
+        'What the next start reads holds the user, not the password that is the diary's key
+        Dim saved As New Global.WindowsApplication2.My.MySettings()
+        Assert.Equal("ann", saved.User)
+        Assert.Equal("", saved.Password)
         Assert.True(login.IsDisposed)
         Assert.True(create.IsDisposed)
         Assert.True(Forms.Diary.Visible)
@@ -247,6 +251,7 @@ Public Class DiaryTests
         Assert.EndsWith("Secret", ReadDiary("lea", "new"))
         Assert.Throws(Of Security.Cryptography.CryptographicException)(Function() ReadDiary("lea", "old"))
         Assert.Equal("new", Global.WindowsApplication2.My.MySettings.Default.Password)
+        Assert.Equal("", New Global.WindowsApplication2.My.MySettings().Password)
         Assert.True(Forms.Diary.Visible)
         Assert.EndsWith("Secret", Forms.Diary.rtbText.Text)
     End Sub

@@ -1,6 +1,6 @@
 Namespace My
 
-    'The user's settings: the current user and password, saved with My.Settings.Save().
+    'The user's settings: the current user, saved with My.Settings.Save(), and the current password.
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
@@ -23,16 +23,8 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
-        Public Property Password() As String
-            Get
-                Return CType(Me("Password"), String)
-            End Get
-            Set(ByVal value As String)
-                Me("Password") = value
-            End Set
-        End Property
+        'The password is the diary's key: it is kept for this run only and never saved with the settings
+        Public Property Password() As String = ""
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _

@@ -61,6 +61,8 @@ Public Class Diary
             rtbText.Text = tofile
         Catch ex As System.Security.Cryptography.CryptographicException
             MessageBox.Show("Incorrect password! Please use a different password!", "Wrong password!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            'Close without saving, so that nothing is written over the diary under the wrong password
+            Me.Close()
         End Try
 
     End Sub

@@ -5,7 +5,8 @@ Public Class LoginForm
             My.Settings.User = txtUsername.Text
             My.Settings.Password = txtPassword.Text
             Diary.Show()
-            Me.Close()
+            'The Diary closes again on a wrong password: the login window then stays for another try
+            If Diary.Visible Then Me.Close()
         Else
             'No diary for this username
             lblNoDiary.Visible = True

@@ -132,6 +132,9 @@ Public Class DiaryTests
         MakeDiary("dan", "pw", "Secret")
         Assert.Equal("Wrong password!", Answer(DialogResult.OK, Sub() LogInAs("dan", "nope")))
         Assert.DoesNotContain("Secret", Forms.Diary.rtbText.Text)
+        'The Diary closes unsaved and the login window stays for another try
+        Assert.False(Forms.Diary.Visible)
+        Assert.True(Forms.LoginForm.Visible)
         Dim login = Shown(Forms.LoginForm)
         login.txtUsername.Text = "nobody"
         login.OK.PerformClick()

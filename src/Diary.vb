@@ -84,7 +84,7 @@ Public Class Diary
 
         If pos >= 0 Then
             'If an entry for the selected date is found, select that entry in the box
-            rtbText.Select(pos, 9)
+            rtbText.Select(pos, DateTimePicker1.Text.Length)
             rtbText.ScrollToCaret()
         Else
             statTextBox.Text = "There is no entry for this date!"

@@ -12,7 +12,7 @@ Public Class Diary
         textChanged = False
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Diary_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Call for Simple 3 Des encrypt and decrypt instance for opening files
         Decode()
 
@@ -229,9 +229,9 @@ Public Class Diary
     End Sub
 
     ''' <summary>
-    ''' Run this sub when pressing the close button on the form.
+    ''' Run this sub when the form closes: its close button, Exit, Switch User or Change Password.
     ''' </summary>
-    Private Sub Close_Click(sender As Object, e As EventArgs) Handles MyBase.FormClosing
+    Private Sub Diary_FormClosing(sender As Object, e As EventArgs) Handles MyBase.FormClosing
 
         Dim msgForm As DialogResult
 

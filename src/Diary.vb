@@ -1,6 +1,6 @@
 Public Class Diary
 
-    Dim textChanged As Boolean = False
+    Dim rtbTextChanged As Boolean = False
 
     Private SearchBarText As String
 
@@ -9,7 +9,7 @@ Public Class Diary
         Encode()
 
         statTextBox.Text = "Diary saved to " & My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & My.Settings.User & "Diary.txt"
-        textChanged = False
+        rtbTextChanged = False
     End Sub
 
     Private Sub Diary_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -70,7 +70,7 @@ Public Class Diary
     Private Sub rtbText_TextChanged(sender As Object, e As EventArgs) Handles rtbText.TextChanged
         statTextBox.Text = "Typing..."
 
-        textChanged = True
+        rtbTextChanged = True
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
@@ -236,12 +236,12 @@ Public Class Diary
         Dim msgForm As DialogResult
 
         'Nothing to save if the form's text hasn't changed at all: the program quits when no window of it is left
-        If textChanged = False Then
+        If rtbTextChanged = False Then
 
         Else
 
             'Inform the user that changes have been made, so they're prompted to save again or discard changes 
-            If textChanged = True Then
+            If rtbTextChanged = True Then
 
                 'Show a MessageBox to ask the user if they want to save
                 msgForm = MessageBox.Show("Do you want to save changes before proceeding?", "Save Changes", MessageBoxButtons.YesNo, MessageBoxIcon.Question)

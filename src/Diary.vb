@@ -235,27 +235,21 @@ Public Class Diary
 
         Dim msgForm As DialogResult
 
-        'Nothing to save if the form's text hasn't changed at all: the program quits when no window of it is left
-        If rtbTextChanged = False Then
+        'Inform the user that changes have been made, so they're prompted to save again or discard changes 
+        If rtbTextChanged = True Then
 
-        Else
+            'Show a MessageBox to ask the user if they want to save
+            msgForm = MessageBox.Show("Do you want to save changes before proceeding?", "Save Changes", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            Select Case msgForm
 
-            'Inform the user that changes have been made, so they're prompted to save again or discard changes 
-            If rtbTextChanged = True Then
+                'If yes is selected
+                Case DialogResult.Yes
+                    'Save the form
+                    btnSave_Click(Me, e)
 
-                'Show a MessageBox to ask the user if they want to save
-                msgForm = MessageBox.Show("Do you want to save changes before proceeding?", "Save Changes", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                Select Case msgForm
+                Case DialogResult.No
 
-                    'If yes is selected
-                    Case DialogResult.Yes
-                        'Save the form
-                        btnSave_Click(Me, e)
-
-                    Case DialogResult.No
-
-                End Select
-            End If
+            End Select
         End If
 
     End Sub

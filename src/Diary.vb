@@ -26,13 +26,10 @@ Public Class Diary
     End Sub
 
     Sub Encode()
-        Dim fromfile, tofile, dpath As String
-
-        'This is the text to be encrypted.
-        dpath = rtbText.Text
+        Dim fromfile, tofile As String
 
         'Take the text to encrypt
-        fromfile = dpath
+        fromfile = rtbText.Text
 
         'Encrypt the data
         Dim Enc3Des = New Simple3Des(My.Settings.Password)
@@ -45,20 +42,16 @@ Public Class Diary
     End Sub
 
     Sub Decode()
-        Dim fromfile, tofile, dpath As String
+        Dim fromfile As String
 
         'Read the encrypted text from the user's diary file
-        dpath = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & My.Settings.User & "Diary.txt")
-
-        'Take the text to decrypt
-        fromfile = dpath
+        fromfile = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & My.Settings.User & "Diary.txt")
 
         'Decrypt the data
         Dim Enc3Des = New Simple3Des(My.Settings.Password)
 
         Try
-            tofile = Enc3Des.DecryptData(fromfile)
-            rtbText.Text = tofile
+            rtbText.Text = Enc3Des.DecryptData(fromfile)
         Catch ex As System.Security.Cryptography.CryptographicException
             MessageBox.Show("Incorrect password! Please use a different password!", "Wrong password!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             'Close without saving, so that nothing is written over the diary under the wrong password

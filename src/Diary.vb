@@ -119,19 +119,19 @@ Public Class Diary
         End If
 
         'Get the length of the search term and save it for searching
-        Dim SearchTermLen As Integer = SearchBarText.Count
+        Dim SearchTermLen As Integer = SearchBarText.Length
 
         'Make the rtb focused
         rtbText.Focus()
 
         'Find the search item using the rich textbox
-        Dim SearchTerm As Integer = rtbText.Find(SearchBarText)
+        Dim SearchTermPos As Integer = rtbText.Find(SearchBarText)
 
         'If the search item was found
-        If SearchTerm >= 0 Then
+        If SearchTermPos >= 0 Then
 
             'Select the position of the search term and highlight it
-            rtbText.Select(SearchTerm, SearchTermLen)
+            rtbText.Select(SearchTermPos, SearchTermLen)
 
             rtbText.SelectionBackColor = Color.AliceBlue
         Else

@@ -50,13 +50,10 @@ Public Class PasswordChange
 
         'Encodes the file with the new password
 
-        Dim PlainText As String
         Dim CryptedText As String
 
-        PlainText = plainTextPassChange
-        Dim password As String = txtNewPassword.Text
-        Dim Simple3Des As New Simple3Des(password)
-        CryptedText = Simple3Des.EncryptData(PlainText)
+        Dim Simple3Des As New Simple3Des(txtNewPassword.Text)
+        CryptedText = Simple3Des.EncryptData(plainTextPassChange)
         My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & My.Settings.User & "Diary.txt", CryptedText, False)
 
 
@@ -68,14 +65,11 @@ Public Class PasswordChange
 
         Dim EncodedText As String = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & My.Settings.User & "Diary.txt")
 
-        Dim password As String = txtPrevPassword.Text
-        Dim Simple3Des As New Simple3Des(password)
+        Dim Simple3Des As New Simple3Des(txtPrevPassword.Text)
         Try
-            Dim PlainText As String = Simple3Des.DecryptData(EncodedText)
+            plainTextPassChange = Simple3Des.DecryptData(EncodedText) 'Stores decoded text for re-encoding
 
-            plainTextPassChange = PlainText 'Stores decoded text for re-encoding
-
-        Catch ex As System.Security.Cryptography.CryptographicException 'ERROR detecting
+        Catch ex As System.Security.Cryptography.CryptographicException 'the previous password is wrong
             lblPasswordMatch.Visible = True
             lblPasswordMatch.Text = "The previous password you entered is incorrect!"
 
